@@ -34,10 +34,10 @@ Friend Class Form2
 
         ' An error while switching to the picked drive is swallowed, so Dir1 keeps its previous
         ' folder.
-        On Error GoTo L0
+        On Error GoTo DriveSwitchFailed
         Dir1.Path = Drive1.Drive
         Exit Sub
-L0:
+DriveSwitchFailed:
     End Sub
     Private Sub Form2_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
