@@ -23,7 +23,7 @@ Friend Class Form2
         File1.Refresh()
         If File1.Items.Count > 0 Then
             Command1.Enabled = True
-            Command1.Text = "Применить " & "(" & File1.Items(0) & ")"
+            Command1.Text = "Применить (" & File1.Items(0) & ")"
         Else
             Command1.Enabled = False
             Command1.Text = "Применить"
